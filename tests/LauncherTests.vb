@@ -1,0 +1,25 @@
+''' <summary>Each job of the launcher's main form, clicked as a user would.</summary>
+Public Class LauncherTests
+
+    <Fact>
+    Public Sub StartShowsMainWindowWithThreeButtons()
+        Using launcher As New Launcher()
+            For Each button In {"ゲーム起動", "マニュアル", "？"}
+                Assert.NotNull(launcher.Window(button))
+            Next
+            Threading.Thread.Sleep(1000)
+            Assert.False(launcher.Program.HasExited)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutOpensAndOkClosesIt()
+        Using launcher As New Launcher()
+            launcher.Click("？")
+            launcher.WaitUntil(Function() launcher.Window("このゲームについて") IsNot Nothing)
+            launcher.Click("OK")
+            launcher.WaitUntil(Function() launcher.Window("このゲームについて") Is Nothing)
+            Assert.False(launcher.Program.HasExited)
+        End Using
+    End Sub
+End Class
