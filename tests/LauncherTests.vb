@@ -22,4 +22,13 @@ Public Class LauncherTests
             Assert.False(launcher.Program.HasExited)
         End Using
     End Sub
+    <Fact>
+    Public Sub GameStartsGameAndEndsLauncher()
+        Using launcher As New Launcher()
+            launcher.Click("ゲーム起動")
+            Assert.True(launcher.Program.WaitForExit(30000))
+            Assert.Equal(0, launcher.Program.ExitCode)
+            launcher.WaitUntil(Function() launcher.Output().Contains("Game.exe (stand-in): the game started"))
+        End Using
+    End Sub
 End Class
