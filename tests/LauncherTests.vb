@@ -31,4 +31,13 @@ Public Class LauncherTests
             launcher.WaitUntil(Function() launcher.Output().Contains("Game.exe (stand-in): the game started"))
         End Using
     End Sub
+    <Fact>
+    Public Sub ManualOpensEachTimeAndLauncherStays()
+        Using launcher As New Launcher()
+            launcher.Click("マニュアル")
+            launcher.Click("マニュアル")
+            launcher.WaitUntil(Function() launcher.Output().Count(Function(line) line = "manual.chm (stand-in): the manual was opened") = 2)
+            Assert.False(launcher.Program.HasExited)
+        End Using
+    End Sub
 End Class
