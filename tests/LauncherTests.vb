@@ -22,6 +22,7 @@ Public Class LauncherTests
             Assert.False(launcher.Program.HasExited)
         End Using
     End Sub
+
     <Fact>
     Public Sub GameStartsGameAndEndsLauncher()
         Using launcher As New Launcher()
@@ -31,6 +32,7 @@ Public Class LauncherTests
             launcher.WaitUntil(Function() launcher.Output().Contains("Game.exe (stand-in): the game started"))
         End Using
     End Sub
+
     <Fact>
     Public Sub ManualOpensEachTimeAndLauncherStays()
         Using launcher As New Launcher()
